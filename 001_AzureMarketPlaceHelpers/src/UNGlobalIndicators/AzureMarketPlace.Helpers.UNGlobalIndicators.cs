@@ -144,4 +144,142 @@ namespace AzureMarketPlace.Helpers.UNGlobalIndicators {
             }
         }
     }
+
+    [System.Data.Services.Common.DataServiceKey("CountryId", "DataSeriesId", "ItemCode", "TableCode", "Year")]
+    [System.Data.Services.Common.EntitySet("Values")]
+    public class Values : INotifyPropertyChanged {
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private string _DataSeriesId;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private short _TableCode;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private short _CountryId;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private string _CountryName;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private short _Year;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private short _ItemCode;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private string _Item;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        private float? _Value;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public static Values CreateValues(string dataSeriesId, short tableCode, short countryId, short year, short itemCode) {
+            Values values = new Values();
+            values.DataSeriesId = dataSeriesId;
+            values.TableCode = tableCode;
+            values.CountryId = countryId;
+            values.Year = year;
+            values.ItemCode = itemCode;
+            return values;
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public string DataSeriesId {
+            get {
+                return _DataSeriesId;
+            }
+            set {
+                _DataSeriesId = value;
+                OnPropertyChanged("DataSeriesId");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public short TableCode {
+            get {
+                return _TableCode;
+            }
+            set {
+                _TableCode = value;
+                OnPropertyChanged("TableCode");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public short CountryId {
+            get {
+                return _CountryId;
+            }
+            set {
+                _CountryId = value;
+                OnPropertyChanged("CountryId");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public string CountryName {
+            get {
+                return _CountryName;
+            }
+            set {
+                _CountryName = value;
+                OnPropertyChanged("CountryName");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public short Year {
+            get {
+                return _Year;
+            }
+            set {
+                _Year = value;
+                OnPropertyChanged("Year");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public short ItemCode {
+            get {
+                return _ItemCode;
+            }
+            set {
+                _ItemCode = value;
+                OnPropertyChanged("ItemCode");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public string Item {
+            get {
+                return _Item;
+            }
+            set {
+                _Item = value;
+                OnPropertyChanged("Item");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public float? Value {
+            get {
+                return _Value;
+            }
+            set {
+                _Value = value;
+                OnPropertyChanged("Value");
+            }
+        }
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        public event PropertyChangedEventHandler PropertyChanged;
+        
+        [GeneratedCode("System.Data.Services.Design", "1.0.0")]
+        protected virtual void OnPropertyChanged(string property) {
+            if ((this.PropertyChanged != null)) {
+                this.PropertyChanged(this, new PropertyChangedEventArgs(property));
+            }
+        }
+    }
 }
