@@ -23,7 +23,6 @@ Public Class JobTests
     Public Sub AWrongAccountGetsTheServiceAnswer401()
         Dim indicators As New UnitedNationsGlobalIndicatorsContainer(standIn.Root("/UnitedNations/GlobalIndicators/"))
         indicators.Credentials = New NetworkCredential(StandIn.Customer, "not-the-key")
-        Dim failure = Assert.Throws(Of DataServiceQueryException)(Sub() indicators.Values.ToList())
-        Assert.Equal(401, CType(failure.InnerException, DataServiceClientException).StatusCode)
+        StandIn.AssertAnswers401(Sub() indicators.Values.ToList())
     End Sub
 End Class

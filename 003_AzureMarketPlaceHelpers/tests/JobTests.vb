@@ -181,7 +181,6 @@ Public Class JobTests
     Public Sub AWrongAccountGetsTheServiceAnswer401()
         Dim crimes As New USCrime2006_2008.datagovCrimesContainer(standIn.Root(ServiceUri.USCrime2006_2008.AbsolutePath))
         crimes.Credentials = New NetworkCredential(StandIn.Customer, "not-the-key")
-        Dim failure = Assert.Throws(Of DataServiceQueryException)(Sub() crimes.CityCrime.ToList())
-        Assert.Equal(401, CType(failure.InnerException, DataServiceClientException).StatusCode)
+        StandIn.AssertAnswers401(Sub() crimes.CityCrime.ToList())
     End Sub
 End Class

@@ -37,6 +37,12 @@ Public NotInheritable Class StandIn
         Return New Uri(New Uri(server.Address), datasetPath)
     End Function
 
+    ''' <summary>Runs the query and expects the service's 401 answer.</summary>
+    Public Shared Sub AssertAnswers401(query As Action)
+        Dim failure = Assert.Throws(Of DataServiceQueryException)(query)
+        Assert.Equal(401, CType(failure.InnerException, DataServiceClientException).StatusCode)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Dispose()
     End Sub

@@ -22,7 +22,6 @@ Public Class JobTests
     Public Sub AWrongAccountGetsTheServiceAnswer401()
         Dim crimes As New datagovCrimesContainer(standIn.Root("/data.gov/Crimes/"))
         crimes.Credentials = New NetworkCredential("someone-else", StandIn.Key)
-        Dim failure = Assert.Throws(Of DataServiceQueryException)(Sub() crimes.CityCrime.ToList())
-        Assert.Equal(401, CType(failure.InnerException, DataServiceClientException).StatusCode)
+        StandIn.AssertAnswers401(Sub() crimes.CityCrime.ToList())
     End Sub
 End Class

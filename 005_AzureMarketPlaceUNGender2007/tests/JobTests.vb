@@ -24,7 +24,6 @@ Public Class JobTests
     Public Sub AWrongAccountGetsTheServiceAnswer401()
         Dim gender As New UnitedNationsGenderInfo2007Container(standIn.Root("/UnitedNations/GenderInfo2007/"))
         gender.Credentials = New NetworkCredential(StandIn.Customer, "not-the-key")
-        Dim failure = Assert.Throws(Of DataServiceQueryException)(Sub() gender.Footnotes.ToList())
-        Assert.Equal(401, CType(failure.InnerException, DataServiceClientException).StatusCode)
+        StandIn.AssertAnswers401(Sub() gender.Footnotes.ToList())
     End Sub
 End Class
