@@ -60,5 +60,6 @@ public sealed class StandIn : IDisposable
     public void Dispose()
     {
         server.Dispose();
+        Directory.Delete(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), true);
     }
 }

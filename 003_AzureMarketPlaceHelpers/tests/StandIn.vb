@@ -45,5 +45,6 @@ Public NotInheritable Class StandIn
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Dispose()
+        IO.Directory.Delete(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), True)
     End Sub
 End Class
