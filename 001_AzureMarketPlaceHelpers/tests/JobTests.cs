@@ -143,7 +143,9 @@ public class JobTests : IClassFixture<StandIn>
     public void C11_HomeValuation()
     {
         HomeValuationApiContainer container = standIn.Container<HomeValuationApiContainer>(ServiceUri.ZillowHomeValuation);
-        Assert.Equal(1001002, container.GetSearchResults("480 Cedar Street", "Portland, OR 97205").Single().ZillowPropertyId);
+        SearchResultsEntity result = container.GetSearchResults("480 Cedar Street", "Portland, OR 97205").Single();
+        Assert.Equal(1001002, result.ZillowPropertyId);
+        Assert.Equal("Downtown", result.RegionName);
         ZestimateEntity zestimate = container.GetZestimate(1001001).Single();
         Assert.Equal("12 Harbor Lane", zestimate.Street);
         Assert.Equal(735000, zestimate.ZestimateAmount);
@@ -175,11 +177,15 @@ public class JobTests : IClassFixture<StandIn>
     public void C13_PropertyDetails()
     {
         PropertyDetailsApiContainer container = standIn.Container<PropertyDetailsApiContainer>(ServiceUri.ZillowPropertyDetails);
-        Assert.Equal(1928, container.GetDeepSearchResults("12 Harbor Lane", "Seattle, WA 98109").Single().YearBuilt);
+        DeepSearchResultsEntity result = container.GetDeepSearchResults("12 Harbor Lane", "Seattle, WA 98109").Single();
+        Assert.Equal(1928, result.YearBuilt);
+        Assert.Equal("Queen Anne", result.RegionName);
         DeepComparablesEntity comparable = container.GetDeepComparables(1001001, 2).ToList()[1];
         Assert.Equal(1001001, comparable.PrincipalZillowPropertyId);
         Assert.Equal(0.81, comparable.Score);
-        Assert.Equal("Flat", container.GetUpdatedPropertyDetails(1001002).Single().EditedFactsRoof);
+        UpdatedPropertyDetailsEntity updated = container.GetUpdatedPropertyDetails(1001002).Single();
+        Assert.Equal("Flat", updated.EditedFactsRoof);
+        Assert.Equal("USD", updated.PriceCurrency);
     }
 
     [Fact]

@@ -109,7 +109,9 @@ Public Class JobTests
     <Fact>
     Public Sub V11_HomeValuation()
         Dim valuation = Container(Of Zillow.HomeValuationApiContainer)(ServiceUri.ZillowHomeValuation)
-        Assert.Equal("Seattle", valuation.GetSearchResults("12 Harbor Lane", "Seattle, WA 98109").Single().City)
+        Dim result = valuation.GetSearchResults("12 Harbor Lane", "Seattle, WA 98109").Single()
+        Assert.Equal("Seattle", result.City)
+        Assert.Equal("Queen Anne", result.RegionName)
         Dim zestimate = valuation.GetZestimate(1001002).Single()
         Assert.Equal(512300.0, zestimate.ZestimateAmount)
         Assert.Equal("USD", zestimate.ZestimateAmountCurrency)
@@ -149,11 +151,14 @@ Public Class JobTests
     <Fact>
     Public Sub V14_PropertyDetails()
         Dim details = Container(Of Zillow.PropertyDetailsApiContainer)(ServiceUri.ZillowPropertyDetails)
-        Assert.Equal(1210.0, details.GetDeepSearchResults("480 Cedar Street", "Portland, OR 97205").Single().FinishedSqFt)
+        Dim result = details.GetDeepSearchResults("480 Cedar Street", "Portland, OR 97205").Single()
+        Assert.Equal(1210.0, result.FinishedSqFt)
+        Assert.Equal("Downtown", result.RegionName)
         Assert.Equal("16 Harbor Lane", details.GetDeepComparables(1001001, 2).ToList()(0).Street)
         Dim updated = details.GetUpdatedPropertyDetails(1001001).Single()
         Assert.Equal("Craftsman bungalow near the water.", updated.HomeDescription)
         Assert.Equal(12S, updated.ImagesCount)
+        Assert.Equal("USD", updated.PriceCurrency)
     End Sub
 
     <Fact>

@@ -77,13 +77,13 @@ namespace AzureMarketPlace.Helpers.Zillow
         private string _LocalRealEstateForSaleByOwnerLink;
         private string _LocalRealEstateForSaleLink;
         /// <summary>
-        /// These region members are declared Nullable&lt;int&gt;, unlike the string-typed
-        /// LocalRealEstate group above. Changing a declared type changes what the client expects to
-        /// read from the feed.
+        /// These region members are declared Nullable&lt;int&gt;, except RegionName, which is text
+        /// like LocalRealEstateName above. Changing a declared type changes what the client expects
+        /// to read from the feed.
         /// </summary>
         private Nullable<int> _RegionId;
         private Nullable<int> _RegionCity;
-        private Nullable<int> _RegionName;
+        private string _RegionName;
         private Nullable<int> _RegionZindexValue;
         private Nullable<int> _RegionZindexOneYearChange;
         private string _RegionOverviewLink;
@@ -718,7 +718,7 @@ namespace AzureMarketPlace.Helpers.Zillow
         }
 
 
-        public Nullable<int> RegionName
+        public string RegionName
         {
             get
             {
@@ -836,10 +836,9 @@ namespace AzureMarketPlace.Helpers.Zillow
         private string _PostingMls;
         private Nullable<double> _Price;
         /// <summary>
-        /// This is declared as Nullable&lt;double&gt;, and the client expects a value that converts
-        /// to that type.
+        /// This is the currency code of Price, text like the other currency fields.
         /// </summary>
-        private Nullable<double> _PriceCurrency;
+        private string _PriceCurrency;
         private string _HomeDetailsLink;
         private string _PhotoGalleryLink;
         private string _HomeInfoLink;
@@ -1110,7 +1109,7 @@ namespace AzureMarketPlace.Helpers.Zillow
         }
 
 
-        public Nullable<double> PriceCurrency
+        public string PriceCurrency
         {
             get
             {

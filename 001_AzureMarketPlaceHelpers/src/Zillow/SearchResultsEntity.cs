@@ -371,8 +371,7 @@ namespace AzureMarketPlace.Helpers.Zillow
 		
 		
 		/// <summary>
-		/// RegionCity and RegionName are typed as int?, so the feed must send numbers here; text in
-		/// these fields would fail to map.
+		/// RegionCity is typed as int?, so the feed must send a number here; RegionName is text.
 		/// </summary>
 		private int? _RegionCity;
 		
@@ -384,9 +383,9 @@ namespace AzureMarketPlace.Helpers.Zillow
 
 		
 		
-		private int? _RegionName;
+		private string _RegionName;
 		
-		public int? RegionName 
+		public string RegionName 
 		{
 			get { return _RegionName; }
 			set { _RegionName = value;}

@@ -150,7 +150,7 @@ Namespace Zillow
         ''' <summary>
         '''Zillow-defined name of the region in which the property resides
         ''' </summary>
-        Public Property RegionName() As Global.System.Nullable(Of Integer)
+        Public Property RegionName() As String
 
         ''' <summary>
         '''Link to the Neighborhood Overview for this region on Zillow.com

@@ -33,7 +33,7 @@ Public Class SearchResultsEntity
 	Public Property RegionForSaleByOwnerLink() As String
 	Public Property RegionForSaleLink() As String
 	Public Property RegionId() As Integer?
-	Public Property RegionName() As Integer?
+	Public Property RegionName() As String
 	Public Property RegionOverviewLink() As String
 	Public Property RegionZindexOneYearChange() As Integer?
 	Public Property RegionZindexValue() As Integer?

@@ -93,7 +93,7 @@ Public Class UpdatedPropertyDetailsEntity
 
     Public Property Price As System.Nullable(Of Double)
 
-    Public Property PriceCurrency As System.Nullable(Of Double)
+    Public Property PriceCurrency As String
 
     Public Property SchoolDistrict As String
 
