@@ -35,6 +35,7 @@ namespace AzureMarketPlace.Helpers
             // already exist there before any call is made.
             regKey = Registry.LocalMachine.OpenSubKey(REGISTRY_PATH);
             string sReturn = regKey.GetValue("CustomerID").ToString();
+            regKey.Close();
             return sReturn;
         }
 
@@ -44,6 +45,7 @@ namespace AzureMarketPlace.Helpers
             RegistryKey regKey;
             regKey = Registry.LocalMachine.OpenSubKey(REGISTRY_PATH);
             string sReturn = regKey.GetValue("AccountKey").ToString();
+            regKey.Close();
             return sReturn;
         }
     }

@@ -6,10 +6,11 @@ Public Class MarketplaceCredentials
     Private Function GetAccountKey() As String
         ' Get the account key from the registry
         Dim registryKeyName As String = "SOFTWARE\TALRONOR\ON VB\AzureMarketplace"
-        Dim registryKey = Registry.LocalMachine.OpenSubKey(registryKeyName)
-        ' The key and its AccountKey value must exist under HKLM; if either is missing, the lookup
-        ' yields Nothing and this line throws.
-        Return registryKey.GetValue("AccountKey").ToString()
+        Using registryKey = Registry.LocalMachine.OpenSubKey(registryKeyName)
+            ' The key and its AccountKey value must exist under HKLM; if either is missing, the lookup
+            ' yields Nothing and this line throws.
+            Return registryKey.GetValue("AccountKey").ToString()
+        End Using
     End Function
 
     ''' <summary>
@@ -24,9 +25,10 @@ Public Class MarketplaceCredentials
     Private Function GetCustomerID() As String
         ' Get the customer ID from the registry
         Dim registryKeyName As String = "SOFTWARE\TALRONOR\ON VB\AzureMarketplace"
-        Dim registryKey = Registry.LocalMachine.OpenSubKey(registryKeyName)
-        ' Throws, like the account key lookup, when the key or CustomerID value is absent.
-        Return registryKey.GetValue("CustomerID").ToString()
+        Using registryKey = Registry.LocalMachine.OpenSubKey(registryKeyName)
+            ' Throws, like the account key lookup, when the key or CustomerID value is absent.
+            Return registryKey.GetValue("CustomerID").ToString()
+        End Using
     End Function
 
     Public Function test() As String
