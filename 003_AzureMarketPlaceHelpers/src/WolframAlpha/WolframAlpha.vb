@@ -44,8 +44,7 @@ Namespace WolframAlpha
             End If
             ' A null Width gives HasValue False and no Width option; a set value is sent as a bare
             ' number without quotes.
-            Dim tempWidth As Global.System.Nullable(Of Integer) = CType(Width,Global.System.Nullable(Of Integer))
-            If (tempWidth.HasValue AndAlso (Not (Width) Is Nothing)) Then
+            If (Width.HasValue AndAlso (Not (Width) Is Nothing)) Then
                 query = query.AddQueryOption("Width", Width.Value)
             End If
             Return query
@@ -73,8 +72,7 @@ Namespace WolframAlpha
                 query = query.AddQueryOption("LatitudeLongitude", ("'" _
                                 + (Global.System.Uri.EscapeDataString(LatitudeLongitude) + "'")))
             End If
-            Dim tempWidth As Global.System.Nullable(Of Integer) = CType(Width,Global.System.Nullable(Of Integer))
-            If (tempWidth.HasValue AndAlso (Not (Width) Is Nothing)) Then
+            If (Width.HasValue AndAlso (Not (Width) Is Nothing)) Then
                 query = query.AddQueryOption("Width", Width.Value)
             End If
             Return query
@@ -102,8 +100,7 @@ Namespace WolframAlpha
                 query = query.AddQueryOption("LatitudeLongitude", ("'" _
                                 + (Global.System.Uri.EscapeDataString(LatitudeLongitude) + "'")))
             End If
-            Dim tempWidth As Global.System.Nullable(Of Integer) = CType(Width,Global.System.Nullable(Of Integer))
-            If (tempWidth.HasValue AndAlso (Not (Width) Is Nothing)) Then
+            If (Width.HasValue AndAlso (Not (Width) Is Nothing)) Then
                 query = query.AddQueryOption("Width", Width.Value)
             End If
             Return query
