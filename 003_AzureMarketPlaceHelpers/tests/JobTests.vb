@@ -131,7 +131,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub V13_NeighborhoodData()
-        Dim neighborhood = Container(Of ZilloW.NeighborhoodDataApiContainer)(ServiceUri.ZillowNeighborhoodData)
+        Dim neighborhood = Container(Of Zillow.NeighborhoodDataApiContainer)(ServiceUri.ZillowNeighborhoodData)
         Assert.Equal("Ballard", neighborhood.GetDemographics(2001, Nothing, Nothing, Nothing, Nothing).Single().Neighborhood)
         Assert.Equal(2010, neighborhood.GetDemographicsByCity("Seattle", "WA", Nothing).Single().RegionId)
         Assert.Equal("Fremont", neighborhood.GetDemographicsByRegionId(2002).Single().Neighborhood)
@@ -168,7 +168,7 @@ Public Class JobTests
         Assert.Equal("Input", Assert.Throws(Of ArgumentNullException)(Sub() Call New WolframAlpha.WolframAlphaFactsContainer(nowhere).GetPlainTextResults(Nothing, Nothing, Nothing, Nothing)).ParamName)
         Assert.Equal("IndicatorCode", Assert.Throws(Of ArgumentNullException)(Sub() Call New WorldBank.WorldDevelopmentIndicatorsContainer(nowhere).GetData("en", "KE", Nothing)).ParamName)
         Assert.Equal("Address", Assert.Throws(Of ArgumentNullException)(Sub() Call New Zillow.HomeValuationApiContainer(nowhere).GetSearchResults(Nothing, "Seattle")).ParamName)
-        Assert.Equal("ZipCode", Assert.Throws(Of ArgumentNullException)(Sub() Call New ZilloW.NeighborhoodDataApiContainer(nowhere).GetRegionChartByZipCode("dollar", Nothing, Nothing, Nothing, Nothing, Nothing)).ParamName)
+        Assert.Equal("ZipCode", Assert.Throws(Of ArgumentNullException)(Sub() Call New Zillow.NeighborhoodDataApiContainer(nowhere).GetRegionChartByZipCode("dollar", Nothing, Nothing, Nothing, Nothing, Nothing)).ParamName)
         Assert.Equal("Address", Assert.Throws(Of ArgumentNullException)(Sub() Call New Zillow.PropertyDetailsApiContainer(nowhere).GetDeepSearchResults(Nothing, "Seattle")).ParamName)
     End Sub
 

@@ -1,4 +1,4 @@
-Namespace ZilloW
+Namespace Zillow
 ''' <summary>
 ''' The coordinates, MarketDeprecated and RegionId are nullable, so a value the feed leaves out
 ''' stays Nothing instead of becoming zero or False.

@@ -1,6 +1,6 @@
 Imports System.Data.Services.Client
 
-Namespace ZilloW
+Namespace Zillow
     
     ''' <summary>
     ''' Typed client for the neighbourhood data feed. Each method only builds a query. Nothing is

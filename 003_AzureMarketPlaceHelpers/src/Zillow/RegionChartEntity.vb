@@ -1,4 +1,4 @@
-Namespace ZilloW
+Namespace Zillow
 Public Class RegionChartEntity
 	Public Property ForSaleByOwnerLink As String
 

@@ -1,4 +1,4 @@
-Namespace ZilloW
+Namespace Zillow
 Public Class RegionChildrenEntity
 
 	''' <summary>
